@@ -141,7 +141,7 @@ Public Class Form1
         End If
 
         Try
-            For Each oItem In ListViewCookies.Items
+            For Each oItem In ListViewCookies.Items.Cast(Of ListViewItem).ToArray
                 If oItem.Checked = True Then
                     sCookieName = oItem.Text.ToString
 
@@ -185,7 +185,7 @@ Public Class Form1
             End If
 
             Try
-                For Each oItem In ListViewCookies.Items
+                For Each oItem In ListViewCookies.Items.Cast(Of ListViewItem).ToArray
                     sCookieName = oItem.Text.ToString
 
                     File.Delete(sFolderPath & sCookieName)

@@ -88,6 +88,72 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub J4_DeleteChecked_DeletesTheCheckedFilesOnly()
+        MakeCookies("", "a", "b", "c")
+        Using form As New Form1
+            form.ListViewCookies.Items(0).Checked = True
+            form.ListViewCookies.Items(1).Checked = True
+            Dim kept = form.ListViewCookies.Items(2)
+            Click(form.btnDeleteChecked)
+            Assert.Equal({kept.Text}, FilesLeft())
+            Assert.Equal({kept}, form.ListViewCookies.Items.Cast(Of ListViewItem))
+
+            Using answers As New Dialogs(Dialogs.Press(DialogResult.OK))
+                Click(form.btnDeleteChecked)
+                Assert.Equal({"No Cookie(s) Selected Notice"}, answers.Captions)
+            End Using
+            Assert.Equal({kept.Text}, FilesLeft())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub J5_DeleteAll_AnsweredNoKeepsAll_AnsweredYesDeletesAll()
+        MakeCookies("", "a", "b", "c", "d")
+        Using form As New Form1
+            Using answers As New Dialogs(Dialogs.Press(DialogResult.No))
+                Click(form.btnDeleteCookiesAll)
+                Assert.Equal({"Delete All Warning"}, answers.Captions)
+            End Using
+            Assert.Equal(4, FilesLeft().Length)
+            Assert.Equal(4, form.ListViewCookies.Items.Count)
+
+            Using answers As New Dialogs(Dialogs.Press(DialogResult.Yes))
+                Click(form.btnDeleteCookiesAll)
+            End Using
+            Assert.Empty(FilesLeft())
+            Assert.Empty(form.ListViewCookies.Items)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub J6_BrowserButtons_StartTheirBrowserWithTheWebsite()
+        Dim log = Path.Combine(Path.GetTempPath(), Guid.NewGuid.ToString("N") & ".log")
+        Environment.SetEnvironmentVariable("BROWSER_STUB_LOG", log)
+        MakeCookies("", "a")
+        Using form As New Form1
+            Using answers As New Dialogs(Dialogs.Press(DialogResult.OK))
+                Click(form.btnGoChrome)
+                Assert.Equal({"No Cookie Selected Notice"}, answers.Captions)
+            End Using
+
+            form.ListViewCookies.Items(0).Checked = True
+            Using answers As New Dialogs()
+                Click(form.btnGoIE)
+                Click(form.btnGoChrome)
+                Click(form.btnGoFirefox)
+                Assert.Empty(answers.Captions)
+            End Using
+            Dim started = Stopwatch.StartNew
+            While (Not File.Exists(log) OrElse File.ReadAllLines(log).Length < 3) AndAlso started.Elapsed.TotalSeconds < 10
+                Threading.Thread.Sleep(100)
+            End While
+            Assert.Equal({"chrome.exe http://a.example.com/", "firefox.exe http://a.example.com/", "iexplore.exe http://a.example.com/"},
+                         File.ReadAllLines(log).OrderBy(Function(l) l))
+        End Using
+        File.Delete(log)
+    End Sub
+
+    <Fact>
     Public Sub J7_MiscSavesBothFolderPaths()
         Using form As New Form1
             form.CookiesFolderPathToolStripMenuItem.PerformClick()
