@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports Cookie_Dealer
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 'The jobs J1-J11 of PROJECT.md, each through Form1 as the program joins it.

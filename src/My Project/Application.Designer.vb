@@ -1,6 +1,3 @@
-Option Strict On
-Option Explicit On
-
 Namespace My
 
     'Starts the program: Form1 is the main form, the program ends when it closes

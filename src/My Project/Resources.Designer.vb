@@ -1,6 +1,3 @@
-Option Strict On
-Option Explicit On
-
 Namespace My.Resources
 
     'A strongly-typed resource class, for looking up the images of My Project/Resources.resx.
