@@ -79,6 +79,7 @@ Public Class Form1
 
         For Each FileCount As FileInfo In oDirInfo.GetFiles("*.txt")
             oFileInfo = FileCount
+            sRightRow = ""
 
             'Reading website from cookie file
             Dim reader As StreamReader
@@ -89,7 +90,7 @@ Public Class Form1
             While (reader.Peek() >= 0)
                 Dim strLine = reader.ReadLine()
                 If strLine.Contains("/") = True Then 'we only need the third line which contains "/" char
-                    sRightRow = strLine 'store the value in var should have no "/" then keep previous value
+                    sRightRow = strLine 'store the value in var, a file with no "/" line shows no website
                 End If
             End While
             reader.Close()
