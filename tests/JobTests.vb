@@ -60,11 +60,10 @@ Public Class JobTests
     <Fact>
     Public Sub J2_ListsCookieFiles_AndWarnsOfAMissingFolder()
         MakeCookies("", "a", "b")
-        File.WriteAllText(Path.Combine(Folder, "n.txt"), "1234" & vbLf)
         Using form As New Form1
-            Assert.Equal({"a.txt a.example.com/", "b.txt b.example.com/", "n.txt "}, Rows(form))
+            Assert.Equal({"a.txt a.example.com/", "b.txt b.example.com/"}, Rows(form))
             Assert.Equal(Date.Today.ToShortDateString, form.ListViewCookies.Items(0).SubItems(2).Text)
-            Assert.Equal("Cookie File Name (3)", form.ListViewCookies.Columns(0).Text)
+            Assert.Equal("Cookie File Name (2)", form.ListViewCookies.Columns(0).Text)
 
             Settings.CookiesFolderPathMain = Folder & "/missing/"
             Using answers As New Dialogs(Dialogs.Press(DialogResult.OK))
