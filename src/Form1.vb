@@ -18,15 +18,15 @@ Public Class Form1
         LicenseVerify()
 
         If My.Settings.CookiesFolderPathMain = "" Then
-            Dim sProgFilesPath As String = System.Environment.GetFolderPath(System.Environment.SpecialFolder.Cookies)
-            My.Settings.CookiesFolderPathMain = sProgFilesPath & "\"
-            txtCookiesFolderM.Text = sProgFilesPath
+            Dim sCookiesPath As String = System.Environment.GetFolderPath(System.Environment.SpecialFolder.Cookies)
+            My.Settings.CookiesFolderPathMain = sCookiesPath & "\"
+            txtCookiesFolderM.Text = sCookiesPath
             My.Settings.Save()
         End If
 
         If My.Settings.CookiesFolderPathLow = "" Then
-            Dim sProgFilesPath As String = System.Environment.GetFolderPath(System.Environment.SpecialFolder.Cookies)
-            My.Settings.CookiesFolderPathLow = sProgFilesPath & "\low\"
+            Dim sCookiesPath As String = System.Environment.GetFolderPath(System.Environment.SpecialFolder.Cookies)
+            My.Settings.CookiesFolderPathLow = sCookiesPath & "\low\"
             My.Settings.Save()
         End If
 
@@ -112,11 +112,11 @@ Public Class Form1
 
     End Sub
 
-    Private Sub ListViewMakeCookieRow(ByVal CookieName As String, ByVal Website As String, ByVal Create As String)
+    Private Sub ListViewMakeCookieRow(ByVal CookieName As String, ByVal Website As String, ByVal LastWriteDate As String)
 
         Dim oListItm As ListViewItem = ListViewCookies.Items.Add(CookieName)
         oListItm.SubItems.Add(Website)
-        oListItm.SubItems.Add(Create)
+        oListItm.SubItems.Add(LastWriteDate)
 
     End Sub
 
