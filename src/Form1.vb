@@ -77,8 +77,7 @@ Public Class Form1
         i = 0
         Dim sRightRow As String = ""
 
-        For Each FileCount As FileInfo In oDirInfo.GetFiles("*.txt")
-            oFileInfo = FileCount
+        For Each oFileInfo In oDirInfo.GetFiles("*.txt")
             sRightRow = ""
 
             'Reading website from cookie file
@@ -96,7 +95,7 @@ Public Class Form1
             reader.Close()
 
             'add to listview
-            ListViewMakeCookieRow(oFileInfo.Name.ToString, sRightRow, oFileInfo.LastWriteTime.ToShortDateString)
+            ListViewMakeCookieRow(oFileInfo.Name, sRightRow, oFileInfo.LastWriteTime.ToShortDateString)
 
             j = j + 1
             'if demo version only show 15 cookies
@@ -144,7 +143,7 @@ Public Class Form1
         Try
             For Each oItem In ListViewCookies.Items.Cast(Of ListViewItem).ToArray
                 If oItem.Checked = True Then
-                    sCookieName = oItem.Text.ToString
+                    sCookieName = oItem.Text
 
                     File.Delete(sFolderPath & sCookieName)
                     'remove row from listview
@@ -187,7 +186,7 @@ Public Class Form1
 
             Try
                 For Each oItem In ListViewCookies.Items.Cast(Of ListViewItem).ToArray
-                    sCookieName = oItem.Text.ToString
+                    sCookieName = oItem.Text
 
                     File.Delete(sFolderPath & sCookieName)
                     'remove row from listview
